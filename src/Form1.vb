@@ -660,13 +660,13 @@ Partial Public Class Form1
     Friend WithEvents Button147 As Button
     Friend WithEvents Button150 As Button
     Friend WithEvents Button148 As Button
-    Friend WithEvents Timer1 As Timer
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Button149 As Button
     Friend WithEvents TextBox3 As TextBox
     Friend WithEvents TextBox2 As TextBox
     Friend WithEvents Button151 As Button
     Friend WithEvents Button152 As Button
-    Friend WithEvents Timer2 As Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents CheckBox8 As CheckBox
     Friend WithEvents RichTextBox42 As RichTextBox
     Friend WithEvents SaveFileDialog42 As SaveFileDialog
@@ -755,7 +755,7 @@ Partial Public Class Form1
     Friend WithEvents Button66 As Button
     Friend WithEvents Button65 As Button
     Friend WithEvents Button64 As Button
-    Friend WithEvents Timer3 As Timer
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
     Friend WithEvents ToolStripTextBox4 As ToolStripTextBox
     Friend WithEvents Button185 As Button
     Friend WithEvents Button186 As Button
@@ -816,7 +816,7 @@ Partial Public Class Form1
     Friend WithEvents RichTextBox47 As RichTextBox
     Friend WithEvents Button208 As Button
     Friend WithEvents CheckBox17 As CheckBox
-    Friend WithEvents Timer4 As Timer
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
     Friend WithEvents Button209 As Button
     Friend WithEvents ContextMenuStrip21 As ContextMenuStrip
     Friend WithEvents ToolStripMenuItem152 As ToolStripMenuItem
@@ -845,7 +845,7 @@ Partial Public Class Form1
     Friend WithEvents CheckBox18 As CheckBox
     Friend WithEvents HScrollBar6 As HScrollBar
     Friend WithEvents Label9 As Label
-    Friend WithEvents Timer5 As Timer
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
     Friend WithEvents Label10 As Label
     Friend WithEvents HScrollBar2 As HScrollBar
     Friend WithEvents Button217 As Button
@@ -873,7 +873,7 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents ToolTip1 As ToolTip
     Friend WithEvents Label13 As Label
-    Friend WithEvents Timer6 As Timer
+    Friend WithEvents Timer6 As System.Windows.Forms.Timer
     Friend WithEvents HScrollBar9 As HScrollBar
     Friend WithEvents Label15 As Label
     Friend WithEvents HScrollBar8 As HScrollBar
@@ -981,12 +981,12 @@ Partial Public Class Form1
     Friend WithEvents Label19 As Label
     Friend WithEvents Label18 As Label
     Friend WithEvents Label17 As Label
-    Friend WithEvents Timer7 As Timer
+    Friend WithEvents Timer7 As System.Windows.Forms.Timer
     Friend WithEvents Label20 As Label
     Friend WithEvents ComboBox6 As ComboBox
-    Friend WithEvents Timer8 As Timer
-    Friend WithEvents Timer9 As Timer
-    Friend WithEvents Timer10 As Timer
+    Friend WithEvents Timer8 As System.Windows.Forms.Timer
+    Friend WithEvents Timer9 As System.Windows.Forms.Timer
+    Friend WithEvents Timer10 As System.Windows.Forms.Timer
     Friend WithEvents 试卷窗口ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents 发送到试卷窗口ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CheckBox25 As CheckBox
@@ -1067,4 +1067,67 @@ Partial Public Class Form1
     ''' current process's own handle has it.
     ''' </summary>
     Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As Integer, ByVal maximumWorkingSetSize As Integer) As Integer
+
+    ''' <summary>
+    ''' The container that Form1.3.vb's GetHostedComponent hands to the menus, timers and tool tip.
+    ''' </summary>
+    Private Function RetrieveHostedComponent() As System.ComponentModel.IContainer
+        Return components
+    End Function
+
+    Private Sub AssignFirstContextMenu(ByVal value As ContextMenuStrip)
+        ContextMenuStrip25 = value
+    End Sub
+
+    Private Sub AssignSecondContextMenu(ByVal value As ContextMenuStrip)
+        ContextMenuStrip20 = value
+    End Sub
+
+    Private Sub AssignToolTip(ByVal value As ToolTip)
+        ToolTip1 = value
+    End Sub
+
+    Private Sub AssignPageSetupDialog(ByVal value As PageSetupDialog)
+        PageSetupDialog1 = value
+    End Sub
+
+    Private Sub AssignPrintDialog(ByVal value As PrintDialog)
+        PrintDialog1 = value
+    End Sub
+
+    Private Sub AssignSaveFileDialog(ByVal value As SaveFileDialog)
+        SaveFileDialog44 = value
+    End Sub
+
+    Private Sub AssignFirstTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer3 = value
+    End Sub
+
+    Private Sub AssignSecondTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer4 = value
+    End Sub
+
+    Private Sub AssignThirdTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer5 = value
+    End Sub
+
+    Private Sub AssignFourthTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer1 = value
+    End Sub
+
+    Private Sub AssignFifthTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer7 = value
+    End Sub
+
+    Private Sub AssignSixthTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer8 = value
+    End Sub
+
+    Private Sub AssignSeventhTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer9 = value
+    End Sub
+
+    Private Sub AssignEighthTimer(ByVal value As System.Windows.Forms.Timer)
+        Timer10 = value
+    End Sub
 End Class
