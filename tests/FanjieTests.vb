@@ -23,9 +23,7 @@ Public Class FanjieTests
 
     <Fact>
     Public Sub ClickButtonRejectsANonButton()
-        Using form As New fanjie()
-            Assert.Throws(Of InvalidCastException)(Sub() fanjie.ClickButton(New Label()))
-        End Using
+        Assert.Throws(Of InvalidCastException)(Sub() fanjie.ClickButton(New Label()))
     End Sub
 
 End Class
