@@ -1060,13 +1060,14 @@ Partial Public Class Form1
     ''' SetProcessWorkingSetSize from kernel32. Passing -1 for both sizes asks Windows to take as
     ''' many pages as it can out of this process's working set. Those pages are not freed: they
     ''' fault back in the next time they are touched. Working-set figures drop, but private bytes
-    ''' and the managed heap stay the same size. Both sizes are declared as 32-bit Integer. The call
+    ''' and the managed heap stay the same size. Both sizes are declared as pointer-sized IntPtr, as the
+    ''' native sizes are, so -1 stays -1 in a 64-bit process. The call
     ''' returns zero on failure. A VB Declare statement sets SetLastError, so
     ''' Marshal.GetLastWin32Error (imported unqualified in this file) gives the reason when read
     ''' right after the call. The process handle passed in needs PROCESS_SET_QUOTA access; the
     ''' current process's own handle has it.
     ''' </summary>
-    Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As Integer, ByVal maximumWorkingSetSize As Integer) As Integer
+    Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As IntPtr, ByVal maximumWorkingSetSize As IntPtr) As Integer
 
     ''' <summary>
     ''' The container that Form1.3.vb's GetHostedComponent hands to the menus, timers and tool tip.
