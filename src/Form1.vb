@@ -1070,7 +1070,7 @@ Partial Public Class Form1
     Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As IntPtr, ByVal maximumWorkingSetSize As IntPtr) As Integer
 
     ''' <summary>
-    ''' The container that Form1.3.vb's GetHostedComponent hands to the menus, timers and tool tip.
+    ''' The container that Form1.ComponentHelpers.vb's GetHostedComponent hands to the menus, timers and tool tip.
     ''' </summary>
     Private Function RetrieveHostedComponent() As System.ComponentModel.IContainer
         Return components
