@@ -1,11 +1,4 @@
-Imports System.IO.Ports
-Imports System.Data.OleDb
-Imports Microsoft.Office.Interop
-Imports System.Threading
 Imports System.ComponentModel
-Imports System.Drawing.Printing
-Imports System.Drawing.Text
-Imports System.Security.Permissions
 Imports System.Runtime.CompilerServices
 
 Partial Public Class Form1
@@ -116,7 +109,7 @@ Partial Public Class Form1
     ''' </summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetFirstTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignFirstTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignFirstTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -156,12 +149,12 @@ Partial Public Class Form1
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetSecondTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSecondTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignSecondTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetThirdTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignThirdTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignThirdTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -290,7 +283,7 @@ Partial Public Class Form1
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetFourthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignFourthTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignFourthTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -456,22 +449,22 @@ Partial Public Class Form1
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetFifthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignFifthTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignFifthTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetSixthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSixthTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignSixthTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetSeventhTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSeventhTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignSeventhTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetEighthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignEighthTimer(DirectCast(o, System.Windows.Forms.Timer))
+        DirectCast(e, Form1).AssignEighthTimer(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>

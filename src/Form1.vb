@@ -1,10 +1,4 @@
-Imports System.Management
-Imports System.Runtime.InteropServices
 Imports Microsoft.VisualBasic.Compatibility.VB6
-Imports System.Runtime.InteropServices.marshal
-Imports System.String
-Imports System.Threading
-Imports System.Threading.Thread
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
@@ -660,13 +654,13 @@ Partial Public Class Form1
     Friend WithEvents Button147 As Button
     Friend WithEvents Button150 As Button
     Friend WithEvents Button148 As Button
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer1 As Timer
     Friend WithEvents Button149 As Button
     Friend WithEvents TextBox3 As TextBox
     Friend WithEvents TextBox2 As TextBox
     Friend WithEvents Button151 As Button
     Friend WithEvents Button152 As Button
-    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As Timer
     Friend WithEvents CheckBox8 As CheckBox
     Friend WithEvents RichTextBox42 As RichTextBox
     Friend WithEvents SaveFileDialog42 As SaveFileDialog
@@ -755,7 +749,7 @@ Partial Public Class Form1
     Friend WithEvents Button66 As Button
     Friend WithEvents Button65 As Button
     Friend WithEvents Button64 As Button
-    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Timer3 As Timer
     Friend WithEvents ToolStripTextBox4 As ToolStripTextBox
     Friend WithEvents Button185 As Button
     Friend WithEvents Button186 As Button
@@ -816,7 +810,7 @@ Partial Public Class Form1
     Friend WithEvents RichTextBox47 As RichTextBox
     Friend WithEvents Button208 As Button
     Friend WithEvents CheckBox17 As CheckBox
-    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents Timer4 As Timer
     Friend WithEvents Button209 As Button
     Friend WithEvents ContextMenuStrip21 As ContextMenuStrip
     Friend WithEvents ToolStripMenuItem152 As ToolStripMenuItem
@@ -845,7 +839,7 @@ Partial Public Class Form1
     Friend WithEvents CheckBox18 As CheckBox
     Friend WithEvents HScrollBar6 As HScrollBar
     Friend WithEvents Label9 As Label
-    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents Timer5 As Timer
     Friend WithEvents Label10 As Label
     Friend WithEvents HScrollBar2 As HScrollBar
     Friend WithEvents Button217 As Button
@@ -873,7 +867,7 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents ToolTip1 As ToolTip
     Friend WithEvents Label13 As Label
-    Friend WithEvents Timer6 As System.Windows.Forms.Timer
+    Friend WithEvents Timer6 As Timer
     Friend WithEvents HScrollBar9 As HScrollBar
     Friend WithEvents Label15 As Label
     Friend WithEvents HScrollBar8 As HScrollBar
@@ -981,12 +975,12 @@ Partial Public Class Form1
     Friend WithEvents Label19 As Label
     Friend WithEvents Label18 As Label
     Friend WithEvents Label17 As Label
-    Friend WithEvents Timer7 As System.Windows.Forms.Timer
+    Friend WithEvents Timer7 As Timer
     Friend WithEvents Label20 As Label
     Friend WithEvents ComboBox6 As ComboBox
-    Friend WithEvents Timer8 As System.Windows.Forms.Timer
-    Friend WithEvents Timer9 As System.Windows.Forms.Timer
-    Friend WithEvents Timer10 As System.Windows.Forms.Timer
+    Friend WithEvents Timer8 As Timer
+    Friend WithEvents Timer9 As Timer
+    Friend WithEvents Timer10 As Timer
     Friend WithEvents 试卷窗口ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents 发送到试卷窗口ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CheckBox25 As CheckBox
@@ -1063,7 +1057,7 @@ Partial Public Class Form1
     ''' and the managed heap stay the same size. Both sizes are declared as pointer-sized IntPtr, as the
     ''' native sizes are, so -1 stays -1 in a 64-bit process. The call
     ''' returns zero on failure. A VB Declare statement sets SetLastError, so
-    ''' Marshal.GetLastWin32Error (imported unqualified in this file) gives the reason when read
+    ''' System.Runtime.InteropServices.Marshal.GetLastWin32Error gives the reason when read
     ''' right after the call. The process handle passed in needs PROCESS_SET_QUOTA access; the
     ''' current process's own handle has it.
     ''' </summary>
@@ -1100,35 +1094,35 @@ Partial Public Class Form1
         SaveFileDialog44 = value
     End Sub
 
-    Private Sub AssignFirstTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignFirstTimer(ByVal value As Timer)
         Timer3 = value
     End Sub
 
-    Private Sub AssignSecondTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignSecondTimer(ByVal value As Timer)
         Timer4 = value
     End Sub
 
-    Private Sub AssignThirdTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignThirdTimer(ByVal value As Timer)
         Timer5 = value
     End Sub
 
-    Private Sub AssignFourthTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignFourthTimer(ByVal value As Timer)
         Timer1 = value
     End Sub
 
-    Private Sub AssignFifthTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignFifthTimer(ByVal value As Timer)
         Timer7 = value
     End Sub
 
-    Private Sub AssignSixthTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignSixthTimer(ByVal value As Timer)
         Timer8 = value
     End Sub
 
-    Private Sub AssignSeventhTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignSeventhTimer(ByVal value As Timer)
         Timer9 = value
     End Sub
 
-    Private Sub AssignEighthTimer(ByVal value As System.Windows.Forms.Timer)
+    Private Sub AssignEighthTimer(ByVal value As Timer)
         Timer10 = value
     End Sub
 End Class
