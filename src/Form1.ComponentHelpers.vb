@@ -34,13 +34,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Unlike the plain field setters, this one hands the menu to AssignFirstContextMenu, so
+    ''' Unlike the plain field setters, this one hands the menu to AssignContextMenuStrip25, so
     ''' whatever that method does on assignment happens here too. Writing the field directly would
     ''' skip it.
     ''' </summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetFirstContextMenu(e As Object, o As Object)
-        DirectCast(e, Form1).AssignFirstContextMenu(DirectCast(o, ContextMenuStrip))
+    Friend Shared Sub SetContextMenuStrip25(e As Object, o As Object)
+        DirectCast(e, Form1).AssignContextMenuStrip25(DirectCast(o, ContextMenuStrip))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -104,17 +104,17 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The timer is stored through AssignFirstTimer rather than by a field write, and the second to
-    ''' eighth timers below follow the same route.
+    ''' The timer is stored through AssignTimer3 rather than by a field write, and the other seven
+    ''' timers below follow the same route.
     ''' </summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetFirstTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignFirstTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer3(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer3(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetSecondContextMenu(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSecondContextMenu(DirectCast(o, ContextMenuStrip))
+    Friend Shared Sub SetContextMenuStrip20(e As Object, o As Object)
+        DirectCast(e, Form1).AssignContextMenuStrip20(DirectCast(o, ContextMenuStrip))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -148,18 +148,18 @@ Partial Public Class Form1
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetSecondTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSecondTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer4(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer4(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetThirdTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignThirdTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer5(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer5(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetToolTip(e As Object, o As Object)
-        DirectCast(e, Form1).AssignToolTip(DirectCast(o, ToolTip))
+    Friend Shared Sub SetToolTip1(e As Object, o As Object)
+        DirectCast(e, Form1).AssignToolTip1(DirectCast(o, ToolTip))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -282,14 +282,15 @@ Partial Public Class Form1
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetFourthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignFourthTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer1(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer1(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Sub SetContextMenuStrip26(e As Object, o As Object)
-        ' ContextMenuStrip26 is written as a field here, while the first and second context menus
-        ' go through Assign methods; a new menu setter has to pick one of these two routes.
+        ' ContextMenuStrip26 is written as a field here, while ContextMenuStrip25 and
+        ' ContextMenuStrip20 go through Assign methods; a new menu setter has to pick one of these
+        ' two routes.
         DirectCast(e, Form1).ContextMenuStrip26 = DirectCast(o, ContextMenuStrip)
     End Sub
 
@@ -304,9 +305,7 @@ Partial Public Class Form1
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetWordFilterToolStripMenuItem(e As Object, o As Object)
-        ' The setter is named SetWordFilterToolStripMenuItem but writes 单词筛选ToolStripMenuItem, so
-        ' searching for the setter name will not find the field.
+    Friend Shared Sub Set单词筛选ToolStripMenuItem(e As Object, o As Object)
         DirectCast(e, Form1).单词筛选ToolStripMenuItem = DirectCast(o, ToolStripMenuItem)
     End Sub
 
@@ -411,10 +410,10 @@ Partial Public Class Form1
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetPageSetupDialog(e As Object, o As Object)
+    Friend Shared Sub SetPageSetupDialog1(e As Object, o As Object)
         ' The page setup, print and save dialogs are stored through Assign methods, while
         ' PrintPreviewDialog1 and OpenFileDialog33 are plain field writes.
-        DirectCast(e, Form1).AssignPageSetupDialog(DirectCast(o, PageSetupDialog))
+        DirectCast(e, Form1).AssignPageSetupDialog1(DirectCast(o, PageSetupDialog))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -423,8 +422,8 @@ Partial Public Class Form1
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetPrintDialog(e As Object, o As Object)
-        DirectCast(e, Form1).AssignPrintDialog(DirectCast(o, PrintDialog))
+    Friend Shared Sub SetPrintDialog1(e As Object, o As Object)
+        DirectCast(e, Form1).AssignPrintDialog1(DirectCast(o, PrintDialog))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -443,28 +442,28 @@ Partial Public Class Form1
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetSaveFileDialog(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSaveFileDialog(DirectCast(o, SaveFileDialog))
+    Friend Shared Sub SetSaveFileDialog44(e As Object, o As Object)
+        DirectCast(e, Form1).AssignSaveFileDialog44(DirectCast(o, SaveFileDialog))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetFifthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignFifthTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer7(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer7(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetSixthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSixthTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer8(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer8(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetSeventhTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignSeventhTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer9(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer9(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetEighthTimer(e As Object, o As Object)
-        DirectCast(e, Form1).AssignEighthTimer(DirectCast(o, Timer))
+    Friend Shared Sub SetTimer10(e As Object, o As Object)
+        DirectCast(e, Form1).AssignTimer10(DirectCast(o, Timer))
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
@@ -502,12 +501,12 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' This returns whatever RetrieveHostedComponent returns, typed as Object, and the cast still
+    ''' This returns whatever RetrieveComponents returns, typed as Object, and the cast still
     ''' throws if e is not a Form1.
     ''' </summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetHostedComponent(e As Object) As Object
-        Return DirectCast(e, Form1).RetrieveHostedComponent()
+    Friend Shared Function GetComponents(e As Object) As Object
+        Return DirectCast(e, Form1).RetrieveComponents()
     End Function
 
     <MethodImpl(MethodImplOptions.NoInlining)>

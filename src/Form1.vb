@@ -1064,65 +1064,65 @@ Partial Public Class Form1
     Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As IntPtr, ByVal maximumWorkingSetSize As IntPtr) As Integer
 
     ''' <summary>
-    ''' The container that Form1.ComponentHelpers.vb's GetHostedComponent hands to the menus, timers and tool tip.
+    ''' The container that Form1.ComponentHelpers.vb's GetComponents hands to the menus, timers and tool tip.
     ''' </summary>
-    Private Function RetrieveHostedComponent() As System.ComponentModel.IContainer
+    Private Function RetrieveComponents() As System.ComponentModel.IContainer
         Return components
     End Function
 
-    Private Sub AssignFirstContextMenu(ByVal value As ContextMenuStrip)
+    Private Sub AssignContextMenuStrip25(ByVal value As ContextMenuStrip)
         ContextMenuStrip25 = value
     End Sub
 
-    Private Sub AssignSecondContextMenu(ByVal value As ContextMenuStrip)
+    Private Sub AssignContextMenuStrip20(ByVal value As ContextMenuStrip)
         ContextMenuStrip20 = value
     End Sub
 
-    Private Sub AssignToolTip(ByVal value As ToolTip)
+    Private Sub AssignToolTip1(ByVal value As ToolTip)
         ToolTip1 = value
     End Sub
 
-    Private Sub AssignPageSetupDialog(ByVal value As PageSetupDialog)
+    Private Sub AssignPageSetupDialog1(ByVal value As PageSetupDialog)
         PageSetupDialog1 = value
     End Sub
 
-    Private Sub AssignPrintDialog(ByVal value As PrintDialog)
+    Private Sub AssignPrintDialog1(ByVal value As PrintDialog)
         PrintDialog1 = value
     End Sub
 
-    Private Sub AssignSaveFileDialog(ByVal value As SaveFileDialog)
+    Private Sub AssignSaveFileDialog44(ByVal value As SaveFileDialog)
         SaveFileDialog44 = value
     End Sub
 
-    Private Sub AssignFirstTimer(ByVal value As Timer)
+    Private Sub AssignTimer3(ByVal value As Timer)
         Timer3 = value
     End Sub
 
-    Private Sub AssignSecondTimer(ByVal value As Timer)
+    Private Sub AssignTimer4(ByVal value As Timer)
         Timer4 = value
     End Sub
 
-    Private Sub AssignThirdTimer(ByVal value As Timer)
+    Private Sub AssignTimer5(ByVal value As Timer)
         Timer5 = value
     End Sub
 
-    Private Sub AssignFourthTimer(ByVal value As Timer)
+    Private Sub AssignTimer1(ByVal value As Timer)
         Timer1 = value
     End Sub
 
-    Private Sub AssignFifthTimer(ByVal value As Timer)
+    Private Sub AssignTimer7(ByVal value As Timer)
         Timer7 = value
     End Sub
 
-    Private Sub AssignSixthTimer(ByVal value As Timer)
+    Private Sub AssignTimer8(ByVal value As Timer)
         Timer8 = value
     End Sub
 
-    Private Sub AssignSeventhTimer(ByVal value As Timer)
+    Private Sub AssignTimer9(ByVal value As Timer)
         Timer9 = value
     End Sub
 
-    Private Sub AssignEighthTimer(ByVal value As Timer)
+    Private Sub AssignTimer10(ByVal value As Timer)
         Timer10 = value
     End Sub
 End Class

@@ -24,7 +24,7 @@ Public Class Form1Tests
                           form.ToolStripMenuItem149, form.ToolStripMenuItem150, form.ToolStripMenuItem151},
                          form.ContextMenuStrip20.Items.Cast(Of ToolStripItem)())
 
-            Dim hosted = CType(Form1.GetHostedComponent(form), IContainer).Components.Cast(Of IComponent)()
+            Dim hosted = CType(Form1.GetComponents(form), IContainer).Components.Cast(Of IComponent)()
             For Each component As IComponent In {form.Timer3, form.Timer4, form.Timer5, form.Timer1,
                                                  form.Timer7, form.Timer8, form.Timer9, form.Timer10, form.ToolTip1}
                 Assert.NotNull(component)
